@@ -63,7 +63,7 @@ Public Class frmDirectory
                 DIR_DIAG.UBound = DIR_DIAG.UBound + 1
                 DIRD(DIR_DIAG.UBound).Name = strDirectory
                 Me.lstDirectory.Items.Add(strDirectory)
-                Call SaveData(False)
+                Call SavedDirectories.SaveData(False)
             Else
                 Dim strQuestion As String = MsgBox("Are you sure you would like to replace the directory location?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Save")
                 If strQuestion = vbNo Then Exit Sub
@@ -71,7 +71,7 @@ Public Class frmDirectory
                 For j = 1 To DIR_DIAG.UBound
                     If UCase(DIRD(j).Name) = UCase(Me.lstDirectory.SelectedItem) Then
                         DIRD(j).Name = strDirectory
-                        Call SaveData(False)
+                        Call SavedDirectories.SaveData(False)
                         Exit For
                     End If
                 Next
@@ -95,7 +95,7 @@ Public Class frmDirectory
                 ' Saved after the delete so the stored list matches. Only the first match is
                 ' handled because duplicates are refused.
                 Call DeleteRecord(i)
-                Call SaveData(False)
+                Call SavedDirectories.SaveData(False)
                 Exit For
             End If
         Next
