@@ -4,6 +4,13 @@ Module DefaultMain
     Public Const REC_DIV As String = "|"
 
     Public PROGRAM As ProgramData
+
+    'Set by the rename dialogs and read by frmMain>
+    Public Text_Find As String, Text_Replace As String, Boolean_Choice As String
+    Public Text_AddLeft As String, Text_AddEnd As String, Text_Rename As String
+    Public Boolean_DoNotoptReplace As Boolean, Boolean_DoNotoptLeft As Boolean
+    Public Boolean_DoNotoptEndFile As Boolean, Boolean_DoNotoptRename As Boolean
+
     Structure ProgramData
         Public Const ID As String = "File_Renamer"  'What Developer calls app used for ini, registry reference>
 
@@ -28,16 +35,18 @@ Module DefaultMain
         ' data file paths from it, and LoadData then reads those paths.
         LoadProgramData()
         LoadFileLocations()
+        BackupData()
 
         Dim frmSplash As New frmSplash
         frmSplash.ShowDialog()
 
         LoadData()
 
-        Dim frmMain As New frmMain
-        frmMain.ShowDialog()
+        Dim frmMenu As New frmMain_Old
+        frmMenu.ShowDialog()
+        SaveData()
 
-        ' This runs only after the main form closes. The report goes to main_ProcCnt.txt inside
+        ' This runs only after the first window closes. The report goes to main_ProcCnt.txt inside
         ' PROGRAM.Directory, which LoadProgramData creates.
         WriteProcedureCounters()
     End Sub
