@@ -271,6 +271,8 @@ Public Class frmMain
         msfFileRename.TextMatrix(0, 1) = "Old Name"
         msfFileRename.TextMatrix(0, 2) = "New Name"
 
+        ' tmrLoad runs this handler a second time, so the list is cleared first.
+        cboFile.Items.Clear()
         For X As Integer = 1 To DIR_DIAG.UBound
             cboFile.Items.Add(DIRD(X).Name)
         Next

@@ -1,0 +1,13 @@
+Public Class frmRename
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+        'frmMain reads the text when Rename is pressed>
+        Text_Rename = txtRename.Text
+        Me.Close()
+    End Sub
+End Class
