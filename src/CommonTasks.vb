@@ -6,8 +6,9 @@ Module CommonTasks
         Return Environment.UserName
     End Function
 
+    'Under Mono, MONO_IOMAP maps the backslashes of a relative path only once it is made full>
     Public Function DirectoryExists(ByVal Path As String) As Boolean
-        Return System.IO.Directory.Exists(Path)
+        Return System.IO.Directory.Exists(System.IO.Path.GetFullPath(Path))
     End Function
 
     Public Sub CreateDirectory(ByVal Path As String)
@@ -16,7 +17,7 @@ Module CommonTasks
     End Sub
 
     Public Function FileExists(ByVal Path As String) As Boolean
-        Return System.IO.File.Exists(Path)
+        Return System.IO.File.Exists(System.IO.Path.GetFullPath(Path))
     End Function
 
     Public Sub FileCopy(ByVal Source As String, ByVal Destination As String)
