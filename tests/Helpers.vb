@@ -1,11 +1,9 @@
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Friend Module Helpers
     ''' <summary>
     ''' Runs Action and answers each message box it raises with the button Reply; returns the
-    ''' boxes' texts in order.
+    ''' boxes' texts in order (Mono's message box form keeps its text in msgbox_text).
     ''' </summary>
     Public Function Answer(ByVal Action As Action, Optional ByVal Reply As String = "OK") As List(Of String)
         Dim Texts As New List(Of String)
