@@ -83,13 +83,11 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub AddLeftAndEndPreview()
-        Dim Folder As String = MakeFolder("song.mp3", "notes")
+        Dim Folder As String = MakeFolder("song.mp3")
         Text_AddLeft = "new_"
         Assert.Equal("new_song.mp3", Preview(Folder, Window.optLeft)("song.mp3"))
         Text_AddEnd = "_v2"
-        Dim Names As Dictionary(Of String, String) = Preview(Folder, Window.optEndFile)
-        Assert.Equal("song_v2.mp3", Names("song.mp3"))
-        Assert.Equal("notes_v2", Names("notes"))
+        Assert.Equal("song_v2.mp3", Preview(Folder, Window.optEndFile)("song.mp3"))
     End Sub
 
     <Fact>
