@@ -51,6 +51,17 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub GridColumnWidthsAreKept()
+        Dim Width As Integer = If(Window.msfFileRename.ColWidth(1) = 120, 130, 120)
+        Window.msfFileRename.ColWidth(1) = Width
+        Window.Close()
+        Using Reopened As New frmMain
+            Reopened.Show()
+            Assert.Equal(Width, Reopened.msfFileRename.ColWidth(1))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CapitalizePreviews()
         Dim Folder As String = MakeFolder("the_big-day (2nd cut) x.mp3", "FILE.TXT")
         Dim Names As Dictionary(Of String, String) = Preview(Folder, Window.optCapitalize)
