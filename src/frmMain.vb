@@ -73,6 +73,7 @@ Public Class frmMain
             For Count = 1 To FileInfo.UBound
                 NameLen = Len(FileInfo.Name(Count))
                 LetterFound = False
+                CapitalizeNext = False
                 For X = 1 To NameLen
                     Letter = Mid(FileInfo.Name(Count), X, 1)
                     If LetterFound = False Then

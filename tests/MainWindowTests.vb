@@ -71,6 +71,10 @@ Public Class MainWindowTests
         Names = Preview(Folder, Window.optCapitalizeLower)
         Assert.Equal("The_Big-Day (2Nd Cut) X.mp3", Names("the_big-day (2nd cut) x.mp3"))
         Assert.Equal("File.txt", Names("FILE.TXT"))
+
+        Names = Preview(MakeFolder("ab_1", "cd_1"), Window.optCapitalize)
+        Assert.Equal("Ab_1", Names("ab_1"))
+        Assert.Equal("Cd_1", Names("cd_1"))
     End Sub
 
     <Fact>
