@@ -89,14 +89,14 @@ Module SavedDirectories
             iFieldCount += 1
 
             'These tests for UBound are required because there are example config files that can be 
-            'downloaded that have several blank records.>
+            'downloaded that have several blank records. A blank record's fields are not stored.>
             If iFieldCount = 1 And DataBuffer(iFieldRecord) <> "" Then DIR_DIAG.UBound += 1
 
             Select Case iFieldCount
                 Case 1
-                    DIRD(CInt(DIR_DIAG.UBound)).Name = DataBuffer(iFieldRecord)
+                    If DataBuffer(iFieldRecord) <> "" Then DIRD(CInt(DIR_DIAG.UBound)).Name = DataBuffer(iFieldRecord)
                 Case 2
-                    DIRD(CInt(DIR_DIAG.UBound)).Field_1 = DataBuffer(iFieldRecord)
+                    If DataBuffer(iFieldRecord - 1) <> "" Then DIRD(CInt(DIR_DIAG.UBound)).Field_1 = DataBuffer(iFieldRecord)
                 ' Fields 3 to 5 are read but ignored. Resetting here makes the next field the
                 ' start of a new record.
                 Case 5
@@ -183,6 +183,8 @@ Module SavedDirectories
     ''' slot keeps a copy. With no records, UBound becomes -1.
     ''' </summary>
     Sub DeleteRecord(ByVal RecordIndex As Double)
+        Counter.DeleteRecord += 1
+
         If RecordIndex <> DIR_DIAG.UBound Then
             'Overwrite current data in record slot>
             Dim iField As Double

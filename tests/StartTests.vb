@@ -19,6 +19,10 @@ Public Class StartTests
         StartProgram("|||||/c\||||")
         Assert.Equal(1, SavedDirectories.DIR_DIAG.UBound)
         Assert.Equal("/c\", DIRD(1).Name)
+
+        StartProgram("/a\|x|||||||||/b\|y|||")
+        Assert.Equal(2, SavedDirectories.DIR_DIAG.UBound)
+        Assert.Equal({"/a\", "x", "/b\"}, {DIRD(1).Name, DIRD(1).Field_1, DIRD(2).Name})
     End Sub
 
     <Fact>
