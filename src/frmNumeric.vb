@@ -156,7 +156,7 @@ Public Class frmNumeric
         End If
 
         ' Without a trailing digit on the end file, the count of every file in the folder becomes
-        ' the cap on loop passes.
+        ' the cap on loop passes. With one, the cap is the passes from the start number to it.
         If IsNumeric(Strings.Right(strFileEndIndex, 1)) = False Then
             'No numeric character at end of the end file name
 
@@ -177,7 +177,7 @@ Public Class frmNumeric
                 End If
                 strFile = Mid(strFileEndIndex, countTwo, 1) & strFile
             Next
-            numEndIndex = CInt(strFile)
+            numEndIndex = CInt(strFile) - numStartIndex + 1
         End If
 
         'Required information for routine
@@ -195,9 +195,10 @@ Public Class frmNumeric
             Dim strFileName As String
             Dim strNewFileName As String
 
-            ' Old names are rebuilt from the old base, the plain number and the start file's
-            ' extension, e.g. img, 8 and .jpg give img8.jpg.
-            strFileName = strDirectory & strOldBase & CStr(i) & extStartFile
+            ' Old names are rebuilt from the old base, the number padded with zeros to the start
+            ' file's digit count and the start file's extension, e.g. img, 8 and .jpg give img8.jpg,
+            ' and after photo0012.jpg comes photo0013.jpg.
+            strFileName = strDirectory & strOldBase & i.ToString(New String("0"c, Len(currentNumber))) & extStartFile
             ' For example, new, _, 1 and .jpg give new_1.jpg, or new1.jpg when No Delimiter has
             ' emptied the box.
             strNewFileName = strDirectory & strNewBase & txtDelimiter.Text & CStr(intGap) & extStartFile

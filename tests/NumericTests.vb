@@ -33,6 +33,17 @@ Public Class NumericTests
     End Sub
 
     <Fact>
+    Public Sub ZeroPaddedSeriesIsRenamedAndRangeEndsAtTheEndNumber()
+        Dim Folder As String = MakeFolder("img008.jpg", "img009.jpg", "img010.jpg")
+        RenameSeries(Folder, "img008.jpg", "img010.jpg")
+        Assert.Equal({"new_5.jpg", "new_6.jpg", "new_7.jpg"}, FilesIn(Folder))
+
+        Folder = MakeFolder("img2.jpg", "img3.jpg", "IMG4.jpg", "img5.jpg")
+        RenameSeries(Folder, "img2.jpg", "IMG4.jpg")
+        Assert.Equal({"IMG4.jpg", "img5.jpg", "new_5.jpg", "new_6.jpg"}, FilesIn(Folder))
+    End Sub
+
+    <Fact>
     Public Sub MissingStartFileOrFolderIsRefused()
         Dim Folder As String = MakeFolder("img1.jpg", "img2.jpg")
         Assert.Equal({"Please enter an existing file!"}, RenameSeries(Folder, "img0.jpg", "img2.jpg"))
