@@ -65,9 +65,15 @@ Public Class frmDirectory
                 Me.lstDirectory.Items.Add(strDirectory)
                 Call SavedDirectories.SaveData(False)
             Else
+                Dim j As Integer
+                For j = 1 To DIR_DIAG.UBound
+                    If UCase(strDirectory) = UCase(DIRD(j).Name) And UCase(DIRD(j).Name) <> UCase(Me.lstDirectory.SelectedItem) Then
+                        MsgBox("Cannot add directory, it already exists!", MsgBoxStyle.Critical, "Error!")
+                        Exit Sub
+                    End If
+                Next
                 Dim strQuestion As String = MsgBox("Are you sure you would like to replace the directory location?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Save")
                 If strQuestion = vbNo Then Exit Sub
-                Dim j As Integer
                 For j = 1 To DIR_DIAG.UBound
                     If UCase(DIRD(j).Name) = UCase(Me.lstDirectory.SelectedItem) Then
                         DIRD(j).Name = strDirectory
@@ -79,6 +85,8 @@ Public Class frmDirectory
                 ' text.
                 Me.lstDirectory.Items.Remove(Me.lstDirectory.SelectedItem)
                 Me.lstDirectory.Items.Add(strDirectory)
+                ' Nothing is selected now, so Save waits for the next selection.
+                Me.lblSave.Enabled = False
             End If
             Beep()
         End If

@@ -24,6 +24,7 @@ Public Class DirectoryTests
             Assert.Equal(2, SavedDirectories.DIR_DIAG.UBound)
 
             Answer(Sub() SaveFolder(Dialog, Dialog.lstDirectory.Items.IndexOf(Second & "\"), Third), "Yes")
+            Assert.False(Dialog.lblSave.Enabled)
             Dialog.lstDirectory.SelectedItem = First & "\"
             Answer(Sub() ClickLink(Dialog.lblDelete), "Yes")
             Assert.Equal({" <<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<<  CLICK HERE TO ENTER NEW DIRECTORY  >>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>>", Third & "\"}, Dialog.lstDirectory.Items.Cast(Of String))
