@@ -31,15 +31,16 @@ Public Class frmMain
 
         Dim Directory2 As String = cboFile.Text
         ' The trailing backslash lets cmdSubmit_Click build the target path as Directory plus the
-        ' new name. The existence check below uses the text as typed.
+        ' new name. The existence check below uses the text as typed, and a refused folder keeps
+        ' the last preview's Directory.
         If Not Microsoft.VisualBasic.Right(Directory2, 1) = "\" Then Directory2 = Directory2 + "\"
-        FileInfo.Directory = Directory2
 
         If Not DirectoryExists(cboFile.Text) Then
             MsgBox("Directory does not exist!", MsgBoxStyle.Critical, "Error!")
             Textbox_HighlightText(cboFile)
             Exit Sub
         End If
+        FileInfo.Directory = Directory2
 
         Me.Cursor = Cursors.WaitCursor
         Me.Enabled = False
@@ -186,9 +187,9 @@ Public Class frmMain
                         Next
                         FileInfo.Rename(Count) = FileInfo.Rename(Count) + TextTemp
                     Else
-                        ' String.Replace is case-sensitive and replaces every occurrence,
-                        ' extension included. It throws ArgumentException when Text_Find is empty.
-                        FileInfo.Rename(Count) = FileInfo.Rename(Count) + Name.Replace(Text_Find, Text_Replace)
+                        ' Replace is case-sensitive and replaces every occurrence, extension
+                        ' included. An empty Text_Find leaves the name as it is.
+                        FileInfo.Rename(Count) = FileInfo.Rename(Count) + Replace(Name, Text_Find, Text_Replace)
                     End If
                 End If
 
@@ -298,14 +299,22 @@ Public Class frmMain
 
     Private Sub cmdSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSubmit.Click
         ' This uses the directory, paths and names from the last preview, not the current combo
-        ' text. Files are renamed in order, and an exception stops the loop with the earlier files
-        ' already renamed.
+        ' text. Files are renamed in order. An unchanged name is skipped, and a file whose new
+        ' name is taken keeps its name and is listed at the end.
+        Dim NotRenamed As String = String.Empty
         For Count = 1 To FileInfo.UBound
             Dim Text As String
             Text = FileInfo.Directory + FileInfo.Rename(Count)
 
-            Microsoft.VisualBasic.Rename(FileInfo.Path(Count), Text)
+            If FileInfo.Rename(Count) <> FileInfo.Name(Count) Then
+                Try
+                    Microsoft.VisualBasic.Rename(FileInfo.Path(Count), Text)
+                Catch ex As System.IO.IOException
+                    NotRenamed = NotRenamed & rsvNL(1) & FileInfo.Name(Count)
+                End Try
+            End If
         Next
+        If NotRenamed <> String.Empty Then MsgBox("These files were not renamed:" & NotRenamed, MsgBoxStyle.Exclamation, "Error!")
 
         Beep()
         ' Submit is disabled so the same list, whose old paths have already been renamed away, is
@@ -347,19 +356,20 @@ Public Class frmMain
 
         Dim Directory2 As String = cboFile.Text
         If Not Microsoft.VisualBasic.Right(Directory2, 1) = "\" Then Directory2 = Directory2 + "\"
-        FileInfo.Directory = Directory2
 
         If Not DirectoryExists(cboFile.Text) Then
             MsgBox("Directory does not exist!", MsgBoxStyle.Critical, "Error!")
             Textbox_HighlightText(cboFile)
             Exit Sub
         End If
+        FileInfo.Directory = Directory2
 
         Me.Cursor = Cursors.WaitCursor
         Me.Enabled = False
 
         ' This lists the current names only. The Name, Path and Rename arrays and the New Name
-        ' column are not filled.
+        ' column are not filled, so Submit waits for the next preview.
+        cmdSubmit.Enabled = False
         msfFileRename.Rows = 1
         Count = 0
         Directory = New System.IO.DirectoryInfo(Directory2)

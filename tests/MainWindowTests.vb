@@ -42,11 +42,14 @@ Public Class MainWindowTests
         Loop
         Assert.Equal({"/a\"}, Shown.cboFile.Items.Cast(Of String))
 
+        Shown.cboFile.Text = MakeFolder("c.txt")
+        Shown.cmdRename.PerformClick()
         Shown.cboFile.Text = MakeFolder("b.txt", "a.txt")
         Shown.cmdRefresh.PerformClick()
         Assert.Equal(3, Shown.msfFileRename.Rows)
         Assert.Equal({"a.txt", "b.txt"}, {Shown.msfFileRename.TextMatrix(1, 1), Shown.msfFileRename.TextMatrix(2, 1)}.OrderBy(Function(n) n))
         Assert.Equal("Old Name", Shown.msfFileRename.TextMatrix(0, 1))
+        Assert.False(Shown.cmdSubmit.Enabled)
         Shown.Dispose()
     End Sub
 
@@ -87,6 +90,8 @@ Public Class MainWindowTests
         Assert.Equal("a0b00.txt", Preview(Folder, Window.optReplace)("a1b22.txt"))
         Text_Find = "@" : Text_Replace = "-"
         Assert.Equal("-1-22.---", Preview(Folder, Window.optReplace)("a1b22.txt"))
+        Text_Find = ""
+        Assert.Equal("a1b22.txt", Preview(Folder, Window.optReplace)("a1b22.txt"))
     End Sub
 
     <Fact>
@@ -125,13 +130,25 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub SubmitSkipsUnchangedNamesAndListsTakenOnes()
+        Dim Folder As String = MakeFolder("B.TXT", "b.txt")
+        Preview(Folder, Window.optUppercase)
+        Assert.Equal({"These files were not renamed:" & vbCrLf & "b.txt"}, Answer(Sub() Window.cmdSubmit.PerformClick()))
+        Assert.Equal({"B.TXT", "b.txt"}, FilesIn(Folder))
+    End Sub
+
+    <Fact>
     Public Sub MissingFolderIsRefused()
-        Window.cboFile.Text = MakeFolder() & "/missing"
+        Dim Folder As String = MakeFolder("one.txt")
+        Text_AddLeft = "x_"
+        Preview(Folder, Window.optLeft)
+        Window.cboFile.Text = Folder & "/missing"
         Assert.Equal({"Directory does not exist!", "Directory does not exist!"},
                      Answer(Sub()
                                 Window.cmdRename.PerformClick()
                                 Window.cmdRefresh.PerformClick()
                             End Sub))
-        Assert.False(Window.cmdSubmit.Enabled)
+        Window.cmdSubmit.PerformClick()
+        Assert.Equal({"x_one.txt"}, FilesIn(Folder))
     End Sub
 End Class
