@@ -8,6 +8,7 @@ Module CommonTasks
 
     'Under Mono, MONO_IOMAP maps the backslashes of a relative path only once it is made full>
     Public Function DirectoryExists(ByVal Path As String) As Boolean
+        If String_IsEmpty(Path) Then Return False
         Return System.IO.Directory.Exists(System.IO.Path.GetFullPath(Path))
     End Function
 

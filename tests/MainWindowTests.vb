@@ -139,13 +139,18 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub MissingFolderIsRefused()
+        ' tmrLoad's second Load sets the combo's text, so the test types after it, as a user does.
+        Do While Window.tmrLoad.Enabled
+            Application.DoEvents()
+        Loop
         Dim Folder As String = MakeFolder("one.txt")
         Text_AddLeft = "x_"
         Preview(Folder, Window.optLeft)
-        Window.cboFile.Text = Folder & "/missing"
         Assert.Equal({"Directory does not exist!", "Directory does not exist!"},
                      Answer(Sub()
+                                Window.cboFile.Text = Folder & "/missing"
                                 Window.cmdRename.PerformClick()
+                                Window.cboFile.Text = ""
                                 Window.cmdRefresh.PerformClick()
                             End Sub))
         Window.cmdSubmit.PerformClick()
