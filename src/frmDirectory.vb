@@ -51,29 +51,24 @@ Public Class frmDirectory
             MsgBox("Directory does not exist!", MsgBoxStyle.Critical, "Error!")
             Call Textbox_HighlightText(Me.txtFile)
         Else
+            For i As Integer = 1 To DIR_DIAG.UBound
+                ' Compared in upper case, so "c:\temp\" is a duplicate of "C:\TEMP\". A replace may
+                ' keep the selected entry's own path.
+                If UCase(strDirectory) = UCase(DIRD(i).Name) And UCase(DIRD(i).Name) <> UCase(Me.lstDirectory.SelectedItem) Then
+                    MsgBox("Cannot add directory, it already exists!", MsgBoxStyle.Critical, "Error!")
+                    Exit Sub
+                End If
+            Next
             If Me.lstDirectory.SelectedItem = ADD_DIRECTORY_TEXT Then
-                For i As Integer = 1 To DIR_DIAG.UBound
-                    ' Compared in upper case, so "c:\temp\" is a duplicate of "C:\TEMP\".
-                    If UCase(strDirectory) = UCase(DIRD(i).Name) Then
-                        MsgBox("Cannot add directory, it already exists!", MsgBoxStyle.Critical, "Error!")
-                        Exit Sub
-                    End If
-                Next
                 ' The count goes up first so the new name lands in the fresh last slot.
                 DIR_DIAG.UBound = DIR_DIAG.UBound + 1
                 DIRD(DIR_DIAG.UBound).Name = strDirectory
                 Me.lstDirectory.Items.Add(strDirectory)
                 Call SavedDirectories.SaveData(False)
             Else
-                Dim j As Integer
-                For j = 1 To DIR_DIAG.UBound
-                    If UCase(strDirectory) = UCase(DIRD(j).Name) And UCase(DIRD(j).Name) <> UCase(Me.lstDirectory.SelectedItem) Then
-                        MsgBox("Cannot add directory, it already exists!", MsgBoxStyle.Critical, "Error!")
-                        Exit Sub
-                    End If
-                Next
                 Dim strQuestion As String = MsgBox("Are you sure you would like to replace the directory location?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Save")
                 If strQuestion = vbNo Then Exit Sub
+                Dim j As Integer
                 For j = 1 To DIR_DIAG.UBound
                     If UCase(DIRD(j).Name) = UCase(Me.lstDirectory.SelectedItem) Then
                         DIRD(j).Name = strDirectory
