@@ -29,18 +29,18 @@ Public Class frmMain
         Dim Count As Integer, Directory As System.IO.DirectoryInfo
         Dim File As System.IO.FileInfo
 
-        Dim Directory2 As String = cboFile.Text
+        Dim DirectoryPath As String = cboFile.Text
         ' The trailing backslash lets cmdSubmit_Click build the target path as Directory plus the
         ' new name. The existence check below uses the text as typed, and a refused folder keeps
         ' the last preview's Directory.
-        If Not Microsoft.VisualBasic.Right(Directory2, 1) = "\" Then Directory2 = Directory2 + "\"
+        If Not Microsoft.VisualBasic.Right(DirectoryPath, 1) = "\" Then DirectoryPath = DirectoryPath + "\"
 
         If Not DirectoryExists(cboFile.Text) Then
             MsgBox("Directory does not exist!", MsgBoxStyle.Critical, "Error!")
             Textbox_HighlightText(cboFile)
             Exit Sub
         End If
-        FileInfo.Directory = Directory2
+        FileInfo.Directory = DirectoryPath
 
         Me.Cursor = Cursors.WaitCursor
         Me.Enabled = False
@@ -54,7 +54,7 @@ Public Class frmMain
         msfFileRename.Rows = 1
         FileInfo.UBound = 0
         Count = 0
-        Directory = New System.IO.DirectoryInfo(Directory2)
+        Directory = New System.IO.DirectoryInfo(DirectoryPath)
         For Each File In Directory.GetFiles
             Count = Count + 1
             FileInfo.UBound = FileInfo.UBound + 1
@@ -105,7 +105,7 @@ Public Class frmMain
                 msfFileRename.TextMatrix(msfFileRename.Rows - 1, 2) = FileInfo.Rename(Count)
             Next
         ElseIf optReplace.Checked = True Then
-            Dim Text_Find_Split() As String, Text_Replace_Split() As String, X As Integer, Name As String
+            Dim Text_Find_Split() As String, Text_Replace_Split() As String, X As Integer
             ' Pattern characters are stored from index 1 so they line up with Mid positions.
             ' Positions past the end of a pattern hold Nothing.
             ReDim Text_Find_Split(999), Text_Replace_Split(999)
@@ -118,7 +118,6 @@ Public Class frmMain
             Dim Numchar As Boolean, Letter As Boolean
 
             For Count = 1 To FileInfo.UBound
-                Name = FileInfo.Name(Count)
                 If Boolean_Choice <> "REGULAR" Then
                     Dim Text As String
                     Text = String.Empty
@@ -189,7 +188,7 @@ Public Class frmMain
                     Else
                         ' Replace is case-sensitive and replaces every occurrence, extension
                         ' included. An empty Text_Find leaves the name as it is.
-                        FileInfo.Rename(Count) = FileInfo.Rename(Count) + Replace(Name, Text_Find, Text_Replace)
+                        FileInfo.Rename(Count) = FileInfo.Rename(Count) + Replace(FileInfo.Name(Count), Text_Find, Text_Replace)
                     End If
                 End If
 
@@ -303,12 +302,9 @@ Public Class frmMain
         ' name is taken keeps its name and is listed at the end.
         Dim NotRenamed As String = String.Empty
         For Count = 1 To FileInfo.UBound
-            Dim Text As String
-            Text = FileInfo.Directory + FileInfo.Rename(Count)
-
             If FileInfo.Rename(Count) <> FileInfo.Name(Count) Then
                 Try
-                    Microsoft.VisualBasic.Rename(FileInfo.Path(Count), Text)
+                    Microsoft.VisualBasic.Rename(FileInfo.Path(Count), FileInfo.Directory + FileInfo.Rename(Count))
                 Catch ex As System.IO.IOException
                     NotRenamed = NotRenamed & rsvNL(1) & FileInfo.Name(Count)
                 End Try
@@ -354,15 +350,15 @@ Public Class frmMain
         Dim Count As Integer, Directory As System.IO.DirectoryInfo
         Dim File As System.IO.FileInfo
 
-        Dim Directory2 As String = cboFile.Text
-        If Not Microsoft.VisualBasic.Right(Directory2, 1) = "\" Then Directory2 = Directory2 + "\"
+        Dim DirectoryPath As String = cboFile.Text
+        If Not Microsoft.VisualBasic.Right(DirectoryPath, 1) = "\" Then DirectoryPath = DirectoryPath + "\"
 
         If Not DirectoryExists(cboFile.Text) Then
             MsgBox("Directory does not exist!", MsgBoxStyle.Critical, "Error!")
             Textbox_HighlightText(cboFile)
             Exit Sub
         End If
-        FileInfo.Directory = Directory2
+        FileInfo.Directory = DirectoryPath
 
         Me.Cursor = Cursors.WaitCursor
         Me.Enabled = False
@@ -372,7 +368,7 @@ Public Class frmMain
         cmdSubmit.Enabled = False
         msfFileRename.Rows = 1
         Count = 0
-        Directory = New System.IO.DirectoryInfo(Directory2)
+        Directory = New System.IO.DirectoryInfo(DirectoryPath)
         For Each File In Directory.GetFiles
             Me.msfFileRename.Rows = Me.msfFileRename.Rows + 1
 
