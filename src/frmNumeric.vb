@@ -52,22 +52,22 @@ Public Class frmNumeric
         Dim i As Integer
         Dim fileNumber As Integer
         Dim fileCount As Integer
-        Dim intGap As Integer
+        Dim intNextNumber As Integer
         Dim strDelimiter As String
         Dim strNewBase As String
         Dim strOldBase As String
-        Dim strGapExists As Boolean
+        Dim blnGapExists As Boolean
         Dim extStartFile As String
         Dim strFileStartIndex As String
         Dim strFileEndIndex As String
         Dim numStartIndex As Integer
         Dim numEndIndex As Integer
-        Dim strFile As String
+        Dim strEndDigits As String
         Dim myDir As System.IO.DirectoryInfo
         Dim myFile As System.IO.FileInfo
         Dim loopOne As Integer
         Dim countOne As Integer
-        Dim currentNumber As String
+        Dim strStartDigits As String
         Dim loopTwo As Integer
         Dim countTwo As Integer
 
@@ -150,9 +150,9 @@ Public Class frmNumeric
                 If IsNumeric(Mid(strFileStartIndex, countOne, 1)) <> blnTrue Then
                     Exit For
                 End If
-                currentNumber = Mid(strFileStartIndex, countOne, 1) & currentNumber
+                strStartDigits = Mid(strFileStartIndex, countOne, 1) & strStartDigits
             Next
-            numStartIndex = CInt(currentNumber)
+            numStartIndex = CInt(strStartDigits)
         End If
 
         ' Without a trailing digit on the end file, the count of every file in the folder becomes
@@ -168,16 +168,16 @@ Public Class frmNumeric
                 numEndIndex = numEndIndex + 1
             Next
         Else
-            strFile = String.Empty
+            strEndDigits = String.Empty
             For loopTwo = 1 To Len(strFileEndIndex)
                 countTwo = Len(strFileEndIndex) - (loopTwo - 1)
                 'If loop returns no numeric values it exits
                 If IsNumeric(Mid(strFileEndIndex, countTwo, 1)) <> blnTrue Then
                     Exit For
                 End If
-                strFile = Mid(strFileEndIndex, countTwo, 1) & strFile
+                strEndDigits = Mid(strFileEndIndex, countTwo, 1) & strEndDigits
             Next
-            numEndIndex = CInt(strFile) - numStartIndex + 1
+            numEndIndex = CInt(strEndDigits) - numStartIndex + 1
         End If
 
         'Required information for routine
@@ -185,9 +185,9 @@ Public Class frmNumeric
         strNewBase = txtNewBase.Text
         strDelimiter = txtDelimiter.Text
         fileNumber = CInt(txtStartNumber.Text)
-        ' intGap is the next new number. It advances only when a file is renamed, so missing old
-        ' numbers leave no gap in the new series.
-        intGap = fileNumber
+        ' intNextNumber advances only when a file is renamed, so missing old numbers leave no gap in
+        ' the new series.
+        intNextNumber = fileNumber
 
         i = numStartIndex
         Do
@@ -198,10 +198,10 @@ Public Class frmNumeric
             ' Old names are rebuilt from the old base, the number padded with zeros to the start
             ' file's digit count and the start file's extension, e.g. img, 8 and .jpg give img8.jpg,
             ' and after photo0012.jpg comes photo0013.jpg.
-            strFileName = strDirectory & strOldBase & i.ToString(New String("0"c, Len(currentNumber))) & extStartFile
+            strFileName = strDirectory & strOldBase & i.ToString(New String("0"c, Len(strStartDigits))) & extStartFile
             ' For example, new, _, 1 and .jpg give new_1.jpg, or new1.jpg when No Delimiter has
             ' emptied the box.
-            strNewFileName = strDirectory & strNewBase & txtDelimiter.Text & CStr(intGap) & extStartFile
+            strNewFileName = strDirectory & strNewBase & txtDelimiter.Text & CStr(intNextNumber) & extStartFile
 
             'Check for and rename first file within loop
             If fileCount = 1 Then
@@ -211,7 +211,7 @@ Public Class frmNumeric
                     CommonTasks.FileCopy(strDirectory & txtStart.Text, strNewFileName)
                     CommonTasks.DeleteFile(strDirectory & txtStart.Text)
                 End If
-                intGap = intGap + 1
+                intNextNumber = intNextNumber + 1
             Else
                 If fileCount > numEndIndex Then
                     'Routine has reached ending number
@@ -227,17 +227,17 @@ Public Class frmNumeric
                         'Routine has reached ending file
                         Exit Do
                     End If
-                    intGap = intGap + 1
+                    intNextNumber = intNextNumber + 1
                 Else
                     ' A missing number only sets the warning flag; i still advances to try the
                     ' next one.
-                    strGapExists = True
+                    blnGapExists = True
                 End If
             End If
             i = i + 1
         Loop
 
-        If strGapExists = False Then
+        If blnGapExists = False Then
             MsgBox("Files were renamed without any problems!", MsgBoxStyle.Information, "File Rename Complete!")
         Else
             MsgBox("Numeric gaps in the file names exist within the directory. Please check to see your targeted files were renamed.", MsgBoxStyle.Exclamation, "File Rename Complete With Partial Success")
