@@ -1,5 +1,5 @@
 Module SavedDirectories
-    Public DIRD(99) As SavedDirectoriesData
+    Public DIRD(SavedDirectoriesDiagnostics.UBoundMax) As SavedDirectoriesData
     Public Counter As SavedDirectoriesCounter
     Public DIR_DIAG As SavedDirectoriesDiagnostics
     Public BackupType As Integer
@@ -72,7 +72,7 @@ Module SavedDirectories
         Dim DataBuffer(iTotalFields) As String
         ' ReDim without Preserve discards any records already in DIRD. For example, 10 fields give
         ' CInt(2) + 9999 = 10001 slots.
-        ReDim DIRD(CInt(iTotalFields / 5) + 9999)
+        ReDim DIRD(CInt(iTotalFields / SavedDirectoriesDiagnostics.LastFillerField) + 9999)
 
         'Rest before loading so total number of fields can be obtained>
         DIR_DIAG.LBound = 1
@@ -95,11 +95,11 @@ Module SavedDirectories
             Select Case iFieldCount
                 Case 1
                     If DataBuffer(iFieldRecord) <> "" Then DIRD(CInt(DIR_DIAG.UBound)).Name = DataBuffer(iFieldRecord)
-                Case 2
+                Case SavedDirectoriesDiagnostics.LastDataField
                     If DataBuffer(iFieldRecord - 1) <> "" Then DIRD(CInt(DIR_DIAG.UBound)).Field_1 = DataBuffer(iFieldRecord)
                 ' Fields 3 to 5 are read but ignored. Resetting here makes the next field the
                 ' start of a new record.
-                Case 5
+                Case SavedDirectoriesDiagnostics.LastFillerField
                     'File Diagonstic specific code>
                     iFieldCount = 0
             End Select
@@ -187,10 +187,10 @@ Module SavedDirectories
 
         If RecordIndex <> DIR_DIAG.UBound Then
             'Overwrite current data in record slot>
-            Dim iField As Double
-            For iField = RecordIndex To DIR_DIAG.UBound - 1
-                DIRD(iField).Name = DIRD(iField + 1).Name
-                DIRD(iField).Field_1 = DIRD(iField + 1).Field_1
+            Dim iRecord As Double
+            For iRecord = RecordIndex To DIR_DIAG.UBound - 1
+                DIRD(iRecord).Name = DIRD(iRecord + 1).Name
+                DIRD(iRecord).Field_1 = DIRD(iRecord + 1).Field_1
             Next
         End If
 
