@@ -16,14 +16,12 @@ Public Class frmDirectory
     End Sub
 
     Private Sub frmDirectory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        With Me
-            ' Handlers test for this exact text to tell adding a folder from replacing one.
-            Me.lstDirectory.Items.Add(ADD_DIRECTORY_TEXT)
-            ' Entries are kept from index 1 to DIR_DIAG.UBound.
-            For i As Integer = 1 To DIR_DIAG.UBound
-                Me.lstDirectory.Items.Add(DIRD(i).Name)
-            Next
-        End With
+        ' Handlers test for this exact text to tell adding a folder from replacing one.
+        Me.lstDirectory.Items.Add(ADD_DIRECTORY_TEXT)
+        ' Entries are kept from index 1 to DIR_DIAG.UBound.
+        For i As Integer = 1 To DIR_DIAG.UBound
+            Me.lstDirectory.Items.Add(DIRD(i).Name)
+        Next
     End Sub
 
     Private Sub lstDirectory_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstDirectory.SelectedIndexChanged

@@ -25,7 +25,6 @@ Public Class frmMain_Old
 	End Sub
 	
 	Private Sub lblJalveto_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblJalveto.LinkClicked
-		Dim sFileName As String = "http://software.jalveto.example"
-		OpenBrowser(sFileName)
+		OpenBrowser("http://software.jalveto.example")
 	End Sub
 End Class
