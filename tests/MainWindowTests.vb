@@ -36,8 +36,7 @@ Public Class MainWindowTests
         StartProgram("/a\||||")
         Dim Shown As New frmMain
         Shown.Show()
-        Dim Until As Date = Now.AddMilliseconds(500)
-        Do While Now < Until
+        Do While Shown.tmrLoad.Enabled
             Application.DoEvents()
         Loop
         Assert.Equal({"/a\"}, Shown.cboFile.Items.Cast(Of String))
